@@ -1,0 +1,122 @@
+Imports System.IO
+Imports System.IO.Ports
+Imports Microsoft
+Partial Public Class Sichtpruefung
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' This writes one value per line with no labels, so whatever reads the file must use exactly
+    ''' this order: 60 text lines, then 61 curve values, 121 lines in all.
+    ''' </summary>
+    Private Sub Speichern()
+
+        Dim Datei As String
+        Dim savefile As New System.Windows.Forms.SaveFileDialog()
+        Dim i As Integer = 0
+        Dim m As Integer = 0
+        '-----------------------------------------------------------------------
+        savefile.InitialDirectory = Verzeichnis
+        ' The customer's last name is offered as the default file name.
+        savefile.FileName = Haupt01.txtName.Text
+        savefile.Filter = " ELTENIA-Datei (*.dat)|*.dat| Alle Dateien (*.*)|*.*"
+        savefile.Title = "Datei zum Speichern auswählen"
+
+        ' If the dialog is cancelled, nothing is created or overwritten.
+        If savefile.ShowDialog() = DialogResult.OK Then
+            Datei = savefile.FileName
+        Else
+            Exit Sub
+        End If
+
+        ' FileMode.Create truncates an existing file of the same name.
+        Dim fs As FileStream = New FileStream(Datei, FileMode.Create)
+        Dim sr As StreamWriter = New StreamWriter(fs)
+
+        sr.WriteLine(Haupt01.txtName.Text)
+        sr.WriteLine(Haupt01.txtVorname.Text)
+        sr.WriteLine(Haupt01.txtStraße.Text)
+        sr.WriteLine(Haupt01.txtPlzOrt.Text)
+        sr.WriteLine(Haupt01.txtHersteller.Text)
+        sr.WriteLine(Haupt01.txtTyp.Text)
+        sr.WriteLine(Haupt01.txtSerNum.Text)
+        sr.WriteLine(Haupt01.txtZugkraft.Text)
+
+        sr.WriteLine(DatumSystem)
+
+        sr.WriteLine(Haupt01.txtPrüfer.Text)
+        sr.WriteLine(Haupt01.txtPruefDatum.Text)
+
+        ' A field that was never set is Nothing and is written as an empty line, which keeps every
+        ' later line in place.
+        sr.WriteLine(opt1_01_out)
+        sr.WriteLine(opt1_03_out)
+        sr.WriteLine(opt1_05_out)
+
+        sr.WriteLine(opt2_01_out)
+        sr.WriteLine(opt2_03_out)
+        sr.WriteLine(opt2_05_out)
+        sr.WriteLine(opt2_07_out)
+        sr.WriteLine(opt2_09_out)
+        sr.WriteLine(opt2_11_out)
+
+        sr.WriteLine(opt3_01_out)
+        sr.WriteLine(opt3_03_out)
+
+        sr.WriteLine(opt4_01_out)
+        sr.WriteLine(opt4_03_out)
+        sr.WriteLine(opt4_05_out)
+        sr.WriteLine(opt4_07_out)
+        sr.WriteLine(opt4_09_out)
+        sr.WriteLine(opt4_11_out)
+        sr.WriteLine(opt4_13_out)
+        sr.WriteLine(opt4_15_out)
+
+        sr.WriteLine(opt5_01_out)
+        sr.WriteLine(opt5_03_out)
+        sr.WriteLine(opt5_05_out)
+        sr.WriteLine(opt5_07_out)
+        sr.WriteLine(opt5_09_out)
+        sr.WriteLine(opt5_11_out)
+        sr.WriteLine(opt5_13_out)
+        sr.WriteLine(opt5_15_out)
+        sr.WriteLine(opt5_17_out)
+        sr.WriteLine(opt5_19_out)
+        sr.WriteLine(opt5_21_out)
+        sr.WriteLine(opt5_23_out)
+        sr.WriteLine(opt5_25_out)
+        sr.WriteLine(opt5_27_out)
+
+        sr.WriteLine(opt6_01_out)
+        sr.WriteLine(opt6_03_out)
+        sr.WriteLine(opt6_05_out)
+        sr.WriteLine(opt6_07_out)
+        sr.WriteLine(opt6_09_out)
+
+        ' In the file, Seil and Draht come after block 6, and Haken comes after opt7_01_out, which
+        ' differs from the declaration order.
+        sr.WriteLine(Seil_out)
+        sr.WriteLine(Draht_out)
+
+        sr.WriteLine(opt7_01_out)
+        sr.WriteLine(Haken_out)
+
+        ' These come from this form's text boxes, not from the txt8_out fields in the module.
+        sr.WriteLine(txt8_01.Text)
+        sr.WriteLine(txt8_02.Text)
+        sr.WriteLine(txt8_03.Text)
+        sr.WriteLine(txt8_04.Text)
+
+        sr.WriteLine(opt0_01_out)
+        sr.WriteLine(PruefText_out)
+        sr.WriteLine(Mangel_out)
+
+        For i = 0 To 60
+            sr.WriteLine(Rmw1(i))
+        Next
+
+        ' Closing flushes the buffered writer, and without it the end of the file can be missing.
+        sr.Close()
+
+    End Sub
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class Sichtpruefung
+    Inherits System.Windows.Forms.Form
+
+End Class
