@@ -1,5 +1,5 @@
 ' Stand-in for Microsoft.VisualBasic.PowerPacks.Printing.PrintForm, which can't be had here.
-' It prints the image of Form through a PrintDocument, or shows it in a print preview.
+' It prints the image of Form (its client area) through a PrintDocument, or shows it in a print preview.
 Imports System.Drawing.Printing
 
 Namespace Microsoft.VisualBasic.PowerPacks.Printing
@@ -10,8 +10,13 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         Public Property PrintAction As PrintAction
 
         Public Sub Print()
-            Dim image As New Bitmap(Form.Width, Form.Height)
-            Form.DrawToBitmap(image, New Rectangle(Point.Empty, image.Size))
+            ' Mono's DrawToBitmap leaves out the child controls, so the image is taken from the
+            ' screen, as the form shows it.
+            Form.Refresh()
+            Dim image As New Bitmap(Form.ClientSize.Width, Form.ClientSize.Height)
+            Using g As Graphics = Graphics.FromImage(image)
+                g.CopyFromScreen(Form.PointToScreen(Point.Empty), Point.Empty, image.Size)
+            End Using
             Using document As New PrintDocument
                 AddHandler document.PrintPage, Sub(sender, e) e.Graphics.DrawImage(image, e.MarginBounds.Location)
                 If PrintAction = PrintAction.PrintToPreview Then
