@@ -67,6 +67,18 @@ Friend Module Programm
         Beantworten(Function(f) TypeOf f Is T, Sub(f) antwort(CType(f, T)))
     End Sub
 
+    ''' <summary>
+    ''' Answers the next message box with ergebnis; its text goes to text. Mono's message box is
+    ''' a form of its own (MessageBoxForm) that keeps the text in msgbox_text.
+    ''' </summary>
+    Sub Meldung(ByVal ergebnis As DialogResult, Optional ByVal text As Action(Of String) = Nothing)
+        Beantworten(Function(f) f.GetType().Name = "MessageBoxForm",
+                    Sub(f)
+                        text?.Invoke(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                        f.DialogResult = ergebnis
+                    End Sub)
+    End Sub
+
     Sub Starten()
         If gestartet Then Return
         gestartet = True
