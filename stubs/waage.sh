@@ -10,7 +10,7 @@ socat pty,link="$port",raw,echo=0 pty,link="$peer",raw,echo=0 &
 trap 'kill $(jobs -p) 2>/dev/null' EXIT
 while [ ! -e "$peer" ]; do sleep 0.1; done
 exec 3<>"$peer"
-od -An -tx1 -w1 -v <&3 | sed -u 's/^/vom Programm:/' &
+stdbuf -o0 od -An -tx1 -w1 -v <&3 | sed -u 's/^/vom Programm:/' &
 if [ -t 0 ]; then
   for ((kraft = 0; ; kraft = kraft < 600 ? kraft + 20 : 600)); do echo "$kraft" >&3; sleep "${PAUSE:-0.3}"; done
 else

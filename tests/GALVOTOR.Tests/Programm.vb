@@ -1,4 +1,5 @@
 Imports System.Collections.Concurrent
+Imports System.Reflection
 Imports System.Threading
 Imports GALVOTOR.My.MyProject
 
@@ -7,13 +8,17 @@ Imports GALVOTOR.My.MyProject
 ''' <summary>
 ''' Runs the program's forms on one UI thread, in a working folder of the tests' own (test.sh
 ''' gives them their own HOME, so their own Mono registry), and starts the program once the way
-''' it starts: Haupt01 shown.
+''' it starts: My.Application's OnCreateMainForm, then Haupt01 shown. The scale stand-in runs
+''' beside it at Port, started first, as a user starts the scale before the program.
 ''' </summary>
 Friend Module Programm
     Friend Ordner As String = Path.Combine(Path.GetTempPath(), "galvotor-tests-" & Guid.NewGuid().ToString("N"))
+    Friend Const Port As String = "/dev/ttyUSB9"
     Friend LizenzGezeigt As Boolean
     Friend WeiterVorZustimmung As Boolean = True
     Private ReadOnly Auftraege As New BlockingCollection(Of Action)
+    Private ReadOnly WaageAusgabe As New Text.StringBuilder
+    Private Waage As Process
     Private gestartet As Boolean
 
     Sub New()
@@ -40,9 +45,17 @@ Friend Module Programm
                                   fertig.Set()
                               End Try
                           End Sub)
-            fertig.Wait()
+            If Not fertig.Wait(TimeSpan.FromSeconds(30)) Then Throw New TimeoutException("UI")
         End Using
         If fehler IsNot Nothing Then Throw New Exception("UI: " & fehler.Message, fehler)
+    End Sub
+
+    Sub Warten(ByVal bis As Func(Of Boolean))
+        Dim ende = Date.Now.AddSeconds(10)
+        Do Until bis()
+            If Date.Now > ende Then Throw New TimeoutException()
+            Thread.Sleep(20)
+        Loop
     End Sub
 
     ''' <summary>
@@ -52,7 +65,7 @@ Friend Module Programm
     Sub Beantworten(ByVal passt As Func(Of Form, Boolean), ByVal antwort As Action(Of Form))
         Dim uhr As New Windows.Forms.Timer With {.Interval = 50}
         AddHandler uhr.Tick, Sub()
-                                 For Each f As Form In Application.OpenForms
+                                 For Each f As Form In Windows.Forms.Application.OpenForms
                                      If f.Visible AndAlso passt(f) Then
                                          uhr.Dispose()
                                          antwort(f)
@@ -74,15 +87,44 @@ Friend Module Programm
     Sub Meldung(ByVal ergebnis As DialogResult, Optional ByVal text As Action(Of String) = Nothing)
         Beantworten(Function(f) f.GetType().Name = "MessageBoxForm",
                     Sub(f)
-                        text?.Invoke(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                        text?.Invoke(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                         f.DialogResult = ergebnis
                     End Sub)
+    End Sub
+
+    ''' <summary>The scale stand-in sends wert; waits until the program's handler has read it.</summary>
+    Sub Senden(ByVal wert As Integer)
+        Waage.StandardInput.WriteLine(wert)
+        Warten(Function() Messwert = wert)
+    End Sub
+
+    ''' <summary>What the program wrote to the scale stand-in so far, in its hex lines.</summary>
+    Function VomProgramm() As String
+        SyncLock WaageAusgabe
+            Return WaageAusgabe.ToString()
+        End SyncLock
+    End Function
+
+    Private Sub WaageStarten()
+        Dim skript = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "waage.sh")
+        Dim start As New ProcessStartInfo("bash", String.Join(" ", skript, Port, Path.Combine(Ordner, "waage"))) With {
+            .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True}
+        start.EnvironmentVariables("PAUSE") = "0"
+        Waage = Process.Start(start)
+        AddHandler Waage.OutputDataReceived, Sub(s, e)
+                                                 SyncLock WaageAusgabe
+                                                     WaageAusgabe.AppendLine(e.Data)
+                                                 End SyncLock
+                                             End Sub
+        Waage.BeginOutputReadLine()
+        Warten(Function() File.Exists(Path.Combine(Ordner, "waage")))
     End Sub
 
     Sub Starten()
         If gestartet Then Return
         gestartet = True
         Directory.CreateDirectory(Ordner)
+        WaageStarten()
         For Each datei In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "install"))
             File.Copy(datei, Path.Combine(Ordner, "C:\ROPO-CHECK100\" & Path.GetFileName(datei)))
         Next
@@ -94,8 +136,10 @@ Friend Module Programm
                                                      l.chkZustimmung.Checked = True
                                                      l.cmdWeiter.PerformClick()
                                                  End Sub)
+               Dim anwendung = Application
+               anwendung.GetType().GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(anwendung, Nothing)
                Forms.Haupt01.Show()
-               Application.DoEvents()
+               Windows.Forms.Application.DoEvents()
            End Sub)
     End Sub
 
