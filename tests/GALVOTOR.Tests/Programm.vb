@@ -92,6 +92,26 @@ Friend Module Programm
                     End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Answers the next file or folder dialog with pfad, as typed into its name box and
+    ''' confirmed. Mono's dialogs are forms (DialogForm) whose owner is the dialog.
+    ''' </summary>
+    Sub Datei(ByVal pfad As String)
+        Beantworten(Function(f) f.GetType().Name = "DialogForm",
+                    Sub(f)
+                        Dim feld = Function(o As Object, name As String) If(o.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance),
+                                                                              o.GetType().BaseType.GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance))
+                        Dim dialog = feld(f, "owner").GetValue(f)
+                        If TypeOf dialog Is FolderBrowserDialog Then
+                            feld(dialog, "selectedPath").SetValue(dialog, pfad)
+                            f.DialogResult = DialogResult.OK
+                        Else
+                            CType(feld(dialog, "fileNameComboBox").GetValue(dialog), ComboBox).Text = pfad
+                            CType(feld(dialog, "openSaveButton").GetValue(dialog), Button).PerformClick()
+                        End If
+                    End Sub)
+    End Sub
+
     ''' <summary>The scale stand-in sends wert; waits until the program's handler has read it.</summary>
     Sub Senden(ByVal wert As Integer)
         Waage.StandardInput.WriteLine(wert)
@@ -125,8 +145,8 @@ Friend Module Programm
         gestartet = True
         Directory.CreateDirectory(Ordner)
         WaageStarten()
-        For Each datei In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "install"))
-            File.Copy(datei, Path.Combine(Ordner, "C:\ROPO-CHECK100\" & Path.GetFileName(datei)))
+        For Each quelle In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "install"))
+            File.Copy(quelle, Path.Combine(Ordner, "C:\ROPO-CHECK100\" & Path.GetFileName(quelle)))
         Next
         Directory.SetCurrentDirectory(Ordner)
         Ui(Sub()
@@ -136,18 +156,28 @@ Friend Module Programm
                                                      l.chkZustimmung.Checked = True
                                                      l.cmdWeiter.PerformClick()
                                                  End Sub)
-               Dim anwendung = Application
-               anwendung.GetType().GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(anwendung, Nothing)
-               Forms.Haupt01.Show()
-               Windows.Forms.Application.DoEvents()
+               Hauptfenster()
            End Sub)
     End Sub
 
-    ''' <summary>My.Forms keeps its default instances per thread, so they are fetched on the UI thread.</summary>
+    Private Sub Hauptfenster()
+        Dim anwendung = Application
+        anwendung.GetType().GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(anwendung, Nothing)
+        Forms.Haupt01.Show()
+        Windows.Forms.Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' My.Forms keeps its default instances per thread, so they are fetched on the UI thread.
+    ''' After Beenden the program is started again, as a second start.
+    ''' </summary>
     Function Haupt() As GALVOTOR.Haupt01
         Starten()
         Dim h As GALVOTOR.Haupt01 = Nothing
-        Ui(Sub() h = Forms.Haupt01)
+        Ui(Sub()
+               If Not Forms.Haupt01.Visible Then Hauptfenster()
+               h = Forms.Haupt01
+           End Sub)
         Return h
     End Function
 End Module
