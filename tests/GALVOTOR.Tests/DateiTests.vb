@@ -61,10 +61,8 @@ Public Class DateiTests
     <Fact>
     Sub BeendenSchliesstSchnittstelleUndFenster()
         Dim h = Haupt()
+        Verbinden(h)
         Ui(Sub()
-               h.ComboBox_Comport.SelectedIndex = -1
-               h.ComboBox_Comport.SelectedItem = Port
-               h.Button_Connect.PerformClick()
                Assert.True(h.SerialPort1.IsOpen)
                h.BeendenToolStripMenuItem1.PerformClick()
                Assert.False(h.SerialPort1.IsOpen)

@@ -118,6 +118,15 @@ Friend Module Programm
         Warten(Function() Messwert = wert)
     End Sub
 
+    ''' <summary>Picks Port under Schnittstelle and presses Verbinden.</summary>
+    Sub Verbinden(ByVal h As GALVOTOR.Haupt01)
+        Ui(Sub()
+               h.ComboBox_Comport.SelectedIndex = -1
+               h.ComboBox_Comport.SelectedItem = Port
+               h.Button_Connect.PerformClick()
+           End Sub)
+    End Sub
+
     ''' <summary>What the program wrote to the scale stand-in so far, in its hex lines.</summary>
     Function VomProgramm() As String
         SyncLock WaageAusgabe

@@ -3,14 +3,6 @@ Imports GALVOTOR.My.MyProject
 
 Public Class PruefstandTests
 
-    Private Shared Sub Verbinden(ByVal h As GALVOTOR.Haupt01)
-        Ui(Sub()
-               h.ComboBox_Comport.SelectedIndex = -1
-               h.ComboBox_Comport.SelectedItem = Port
-               h.Button_Connect.PerformClick()
-           End Sub)
-    End Sub
-
     ''' <summary>One tick of the Wait timer, as the timer raises it.</summary>
     Private Shared Sub Takt(ByVal h As GALVOTOR.Haupt01, Optional ByVal anzahl As Integer = 1)
         Dim tick = GetType(Windows.Forms.Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance)
