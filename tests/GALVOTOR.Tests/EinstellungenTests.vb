@@ -40,6 +40,7 @@ Public Class EinstellungenTests
     Sub DruckeinstellungenSpeichernUndAbbruch()
         Dim h = Haupt()
         Dim druck = Path.Combine(Ordner, "C:\ROPO-CHECK100\druck.ini")
+        Dim vorher = File.ReadAllLines(druck)
         Ui(Sub()
                Beantworten(Of GALVOTOR.Raender)(Sub(r)
                                                     r.txtRandLinks.Text = "80"
@@ -59,6 +60,7 @@ Public Class EinstellungenTests
                Assert.False(Forms.Raender.Visible)
            End Sub)
         Assert.Equal("80", File.ReadAllLines(druck)(2))
+        File.WriteAllLines(druck, vorher)
     End Sub
 
 End Class
