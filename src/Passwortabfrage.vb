@@ -7,10 +7,10 @@ Private Sub cmdOK_Click(sender As Object, e As EventArgs) Handles cmdOk.Click
 
     ' ShowDialog blocks, so this prompt closes only after the chosen service screen is closed.
     Select Case Eingabe
-        Case "906090"
+        Case My.Settings.PasswortService1
             Service1.ShowDialog()
             Me.Close()
-        Case "261160"
+        Case My.Settings.PasswortService2
             Service2.ShowDialog()
             Me.Close()
         Case Else

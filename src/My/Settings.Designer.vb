@@ -43,6 +43,24 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("906090")>  _
+        Public ReadOnly Property PasswortService1() As String
+            Get
+                Return CType(Me("PasswortService1"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("261160")>  _
+        Public ReadOnly Property PasswortService2() As String
+            Get
+                Return CType(Me("PasswortService2"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

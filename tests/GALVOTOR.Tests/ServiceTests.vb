@@ -23,6 +23,17 @@ Public Class ServiceTests
                h.UserModeToolStripMenuItem.PerformClick()
                Assert.Equal("500", startwert)
                Assert.False(Forms.Passwortabfrage.Visible)
+
+               GALVOTOR.My.Settings("PasswortService1") = "112233"
+               startwert = Nothing
+               Passwort("112233")
+               Beantworten(Of GALVOTOR.Service1)(Sub(s)
+                                                     startwert = s.txtStartWert.Text
+                                                     s.cmdVerwerfen.PerformClick()
+                                                 End Sub)
+               h.UserModeToolStripMenuItem.PerformClick()
+               GALVOTOR.My.Settings.Reload()
+               Assert.Equal("500", startwert)
            End Sub)
     End Sub
 
