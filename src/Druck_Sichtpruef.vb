@@ -90,6 +90,7 @@ Public Class Druck_Sichtpruef
 
 
         g.DrawImage(Logo, ul)
+        Logo.Dispose()
 
 
         ' Header labels sit 20 units apart, relative to RandOben. Their values are drawn at +100
