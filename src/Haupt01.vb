@@ -54,16 +54,11 @@ Public Class Haupt01
                 ' Turning this check off lets the worker thread write straight into the labels
                 ' below instead of marshalling the calls to the UI thread.
                 CheckForIllegalCrossThreadCalls = False
-                ' A Byte holds at most 255. If more bytes are waiting, the conversion throws and
-                ' the empty Catch drops that reading without a message.
-                Dim anz_byte As Byte
+                Dim anz_byte As Integer
                 anz_byte = SerialPort1.BytesToRead
                 staLabel4.Text = anz_byte
                 Messwert = SerialPort1.ReadExisting()
                 lblDisplay.Text = Messwert
-                ' Anything that arrived after ReadExisting is thrown away, so Messwert always
-                ' holds the most recent chunk and never a backlog.
-                SerialPort1.DiscardInBuffer()
             End If
         Catch ex As Exception
         End Try
