@@ -14,11 +14,13 @@ Public Class Druck_Zugpruef
         lblZpTyp.Text = Haupt01.txtTyp.Text
         lblZpSerNum.Text = Haupt01.txtSerNum.Text
         lblZpZugkraft.Text = Haupt01.txtZugkraft.Text
-        ' Brake target is 1.25 × rated pull, e.g. 20 kN gives 25. CDbl throws on empty or
-        ' non-numeric text.
-        lblZpFBremseSoll.Text = CDbl(Haupt01.txtZugkraft.Text) * 1.25
-        ' Permitted pull is 1.1 × rated pull, e.g. 20 kN gives 22.
-        lblZpFZugZulaessig.Text = CDbl(Haupt01.txtZugkraft.Text) * 1.1
+        ' Brake target is 1.25 × rated pull, e.g. 20 kN gives 25. Without a number for the rated
+        ' pull both values stay empty.
+        If IsNumeric(Haupt01.txtZugkraft.Text) Then
+            lblZpFBremseSoll.Text = CDbl(Haupt01.txtZugkraft.Text) * 1.25
+            ' Permitted pull is 1.1 × rated pull, e.g. 20 kN gives 22.
+            lblZpFZugZulaessig.Text = CDbl(Haupt01.txtZugkraft.Text) * 1.1
+        End If
         lblZpDatum.Text = DatumPruefung
         lblZpPruefer.Text = Haupt01.txtPrüfer.Text
 

@@ -69,7 +69,7 @@ Public Class Haupt01
     ''' full run, so after Trennen a new start carries on from the old count.
     ''' </summary>
     Private Sub cmdStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStart.Click
-        If txtZugkraft.Text = "" Then
+        If Not IsNumeric(txtZugkraft.Text) Then
             MessageBox.Show("keine Zugkraft eingegeben")
             Exit Sub
 

@@ -41,7 +41,7 @@ Public Class BerichtTests
     End Sub
 
     <Fact>
-    Sub ZugpruefungOhneZugkraftWirft()
+    Sub ZugpruefungOhneZugkraftZeigtBerichtOhneSollwerte()
         Dim h = Haupt()
         Ui(Sub()
                h.txtZugkraft.Text = ""
@@ -50,8 +50,11 @@ Public Class BerichtTests
                AddHandler Windows.Forms.Application.ThreadException, fangen
                h.cmdForstZug.PerformClick()
                RemoveHandler Windows.Forms.Application.ThreadException, fangen
-               Assert.IsType(Of InvalidCastException)(fehler)
-               Forms.Druck_Zugpruef.Close()
+               Assert.Null(fehler)
+               Dim z = Forms.Druck_Zugpruef
+               Assert.True(z.Visible)
+               Assert.Equal("", z.lblZpFBremseSoll.Text & z.lblZpFZugZulaessig.Text)
+               z.Close()
            End Sub)
     End Sub
 

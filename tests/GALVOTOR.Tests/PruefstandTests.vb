@@ -98,11 +98,14 @@ Public Class PruefstandTests
         Verbinden(h)
         Dim text As String = Nothing
         Ui(Sub()
-               h.txtZugkraft.Text = ""
-               Meldung(DialogResult.OK, Sub(t) text = t)
-               h.cmdStart.PerformClick()
-               Assert.Equal("keine Zugkraft eingegeben", text)
-               Assert.False(h.Wait.Enabled)
+               For Each eingabe In {"", "vier"}
+                   text = Nothing
+                   h.txtZugkraft.Text = eingabe
+                   Meldung(DialogResult.OK, Sub(t) text = t)
+                   h.cmdStart.PerformClick()
+                   Assert.Equal("keine Zugkraft eingegeben", text)
+                   Assert.False(h.Wait.Enabled)
+               Next
                Forms.Service1.txtStartWert.Text = "300"
                h.txtZugkraft.Text = "4"
                h.cmdStart.PerformClick()
