@@ -88,10 +88,8 @@ Public Class Haupt01
     End Sub
 
     ''' <summary>
-    ''' This runs the pull-and-brake sequence, one step per tick. Ticks 1-16 pull, 18-32 stop, 34-48
-    ''' pull and 50-64 stop. After tick 65 it asks for the target force and holds it. At c = 17, 33,
-    ''' 49 and 65 none of the phase ranges match, so those ticks fall through to the force checks
-    ''' below.
+    ''' This runs the pull-and-brake sequence, one step per tick. Ticks 1-16 pull, 17-32 stop, 33-48
+    ''' pull and 49-64 stop. From tick 65 it asks for the target force and holds it.
     ''' </summary>
     Private Sub Wait_Tick(ByVal sender As System.Object, _
  ByVal e As System.EventArgs) Handles Wait.Tick
@@ -148,19 +146,19 @@ Public Class Haupt01
                     lblAblauf.Text = "Z I E H E N"
                     GoTo weiter
                 End If
-                If c > 17 And c <= 32 Then
+                If c > 16 And c <= 32 Then
                     lblAblauf.BackColor = Color.Red
                     lblAblauf.Font = New Font("Arial", 48)
                     lblAblauf.Text = "S T O P"
                     GoTo weiter
                 End If
-                If c > 33 And c <= 48 Then
+                If c > 32 And c <= 48 Then
                     lblAblauf.BackColor = Color.LimeGreen
                     lblAblauf.Font = New Font("Arial", 36)
                     lblAblauf.Text = "Z I E H E N"
                     GoTo weiter
                 End If
-                If c > 49 And c <= 64 Then
+                If c > 48 And c <= 64 Then
                     lblAblauf.BackColor = Color.Red
                     lblAblauf.Font = New Font("Arial", 48)
                     lblAblauf.Text = "S T O P"
@@ -169,7 +167,7 @@ Public Class Haupt01
                 ' The target is the Zugkraft entry times 125. For an entry of 4 the display must
                 ' reach 4 * 125 = 500. Because of dd = 0, this prompt is shown only until the
                 ' target is first reached and never again after that.
-                If c > 65 And Messwert <= txtZugkraft.Text * 125 And dd = 0 Then
+                If c > 64 And Messwert <= txtZugkraft.Text * 125 And dd = 0 Then
                     lblAblauf.BackColor = Color.LimeGreen
                     lblAblauf.Font = New Font("Arial", 22)
                     lblAblauf.Text = "Zugkraft auf " & txtZugkraft.Text * 125 & " erhöhen!"
@@ -221,7 +219,7 @@ weiter:
 
 
     ''' <summary>
-    ''' Resetting c makes the next start begin at the first pull phase.
+    ''' Resetting c and dd makes the next start begin at the first pull phase with a full brake hold.
     ''' </summary>
     Private Sub cmdStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStop.Click
         cmdStart.Enabled = True
@@ -233,6 +231,7 @@ weiter:
         lblAblauf.BackColor = Color.WhiteSmoke
         lblAblauf.Text = ""
         c = 0
+        dd = 0
     End Sub
 
     ''' <summary>
