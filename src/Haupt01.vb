@@ -338,6 +338,7 @@ weiter:
         opt0_01_out = ""
         PruefText_out = ""
         Mangel_out = ""
+        Array.Clear(Rmw1, 0, Rmw1.Length)
 
     End Sub
     Private Sub NeueDateiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NeueDateiToolStripMenuItem.Click
