@@ -1,4 +1,0 @@
-Partial Class Sichtpruefung
-    Inherits System.Windows.Forms.Form
-
-End Class
