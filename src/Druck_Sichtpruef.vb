@@ -38,8 +38,6 @@ Public Class Druck_Sichtpruef
         Dim RandL As Integer
         Dim RandO As Integer
 
-        Dim vortext1 As String
-
 
         'Einlesen der Seitenränder
 
@@ -63,8 +61,6 @@ Public Class Druck_Sichtpruef
         ' and RandL 20 put it at x 70.
         Dim ul As Point = New Point(RandLinks + RandL, RandOben + RandO)
 
-        vortext1 = Sichtpruefung.opt1_01.Text()
-
         '####################################################################'
 
 
@@ -72,22 +68,15 @@ Public Class Druck_Sichtpruef
 
         Dim g As Graphics = e.Graphics
 
-        Dim area As RectangleF = g.VisibleClipBounds
         Dim Font7 As New System.Drawing.Font("Arial", 7)
         Dim Font8 As New System.Drawing.Font("Arial", 8)
         Dim blueBrush As System.Drawing.Brush = System.Drawing.Brushes.Blue     ' Use Blue for brush color
-
-        Dim pm As Printing.Margins = PrintDocument2.DefaultPageSettings.Margins
 
         Dim whitePen As New Pen(Color.LightGray, 1)        'Zeichne Rahmen
 
 
         ' Printer graphics use hundredths of an inch by default, so every coordinate here is in
         ' 1/100 inch. For example, the footer at 1120 sits 11.2 inches down the page.
-        area.Offset(RandLinks, RandOben)
-        area.Width = RandLinks + RandBreite
-        area.Height = RandOben + RandHoehe
-
 
         g.DrawImage(Logo, ul)
         Logo.Dispose()

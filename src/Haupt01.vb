@@ -96,7 +96,6 @@ Public Class Haupt01
 
 
         Dim i As Integer
-        Dim z As Integer
         Dim z1 As Integer
 
         If c = 0 Then
@@ -359,8 +358,6 @@ weiter:
         '//////////////////////////////////////////////////////////////////// Grunddaten hinzu fügen
         Dim i As Integer
 
-        Dim j_z As Integer = Nothing
-
         Dim DateiPfad As String
         Dim Datei As FileStream
         Dim file As StreamReader
@@ -451,9 +448,7 @@ weiter:
 
                 ' The 61 lines are the one-per-second readings that Save writes from Rmw1.
                 For i = 0 To 60
-                    Rmw1(i) = Rmw(j_z)
                     Rmw1(i) = file.ReadLine()
-                    j_z += 3
                 Next i
 
                 file.Close()

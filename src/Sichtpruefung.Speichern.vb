@@ -13,7 +13,6 @@ Partial Public Class Sichtpruefung
         Dim Datei As String
         Dim savefile As New System.Windows.Forms.SaveFileDialog()
         Dim i As Integer = 0
-        Dim m As Integer = 0
         '-----------------------------------------------------------------------
         savefile.InitialDirectory = Verzeichnis
         ' The customer's last name is offered as the default file name.
