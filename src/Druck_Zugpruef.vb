@@ -27,7 +27,7 @@ Public Class Druck_Zugpruef
     End Sub
 
     'Diagramm erzeugen und füllen mit Werten
-    Private Sub Druck_Zugpruef_Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub dChart_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Integer = 0 ' Datentyp Integer der Punkte
         ' Clearing drops the designer series, so Series(0) below is "Kunde".
         dChart.Series.Clear()
