@@ -1,5 +1,4 @@
 Partial Public Class Sichtpruefung
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Restores the radio buttons from the stored result strings. Within each pair the odd-numbered

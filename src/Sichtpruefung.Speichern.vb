@@ -2,7 +2,6 @@ Imports System.IO
 Imports System.IO.Ports
 Imports Microsoft
 Partial Public Class Sichtpruefung
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' This writes one value per line with no labels, so whatever reads the file must use exactly

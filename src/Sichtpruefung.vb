@@ -1,5 +1,4 @@
 Partial Public Class Sichtpruefung
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Load fires once, before the form is first shown, so the header labels and the checklist are
