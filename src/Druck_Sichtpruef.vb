@@ -278,10 +278,10 @@ Public Class Druck_Sichtpruef
         g.DrawString(" 8. Bemerkungen: ", Font7, System.Drawing.Brushes.Black, New Point(RandLinks, 930))
         ' The four remark lines start at +120, not +150, so they have more width. They are 15
         ' units apart and fit inside the box from 925 to 1005.
-        g.DrawString(txt8_01_out.Text, Font7, System.Drawing.Brushes.Black, New Point(RandLinks + 120, 930))
-        g.DrawString(txt8_02_out.Text, Font7, System.Drawing.Brushes.Black, New Point(RandLinks + 120, 945))
-        g.DrawString(txt8_03_out.Text, Font7, System.Drawing.Brushes.Black, New Point(RandLinks + 120, 960))
-        g.DrawString(txt8_04_out.Text, Font7, System.Drawing.Brushes.Black, New Point(RandLinks + 120, 975))
+        g.DrawString(txt8_01_out, Font7, System.Drawing.Brushes.Black, New Point(RandLinks + 120, 930))
+        g.DrawString(txt8_02_out, Font7, System.Drawing.Brushes.Black, New Point(RandLinks + 120, 945))
+        g.DrawString(txt8_03_out, Font7, System.Drawing.Brushes.Black, New Point(RandLinks + 120, 960))
+        g.DrawString(txt8_04_out, Font7, System.Drawing.Brushes.Black, New Point(RandLinks + 120, 975))
 
         g.DrawRectangle(whitePen, RandLinks, 1010, RandLinks + (RandBreite - RandLinks), 30)
         g.DrawString(" 9. Prüfergebnis: ", Font7, System.Drawing.Brushes.Black, New Point(RandLinks, 1020))

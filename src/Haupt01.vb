@@ -329,10 +329,10 @@ weiter:
         opt7_01_out = ""
         Haken_out = ""
 
-        Sichtpruefung.txt8_01.Text = ""
-        Sichtpruefung.txt8_02.Text = ""
-        Sichtpruefung.txt8_03.Text = ""
-        Sichtpruefung.txt8_04.Text = ""
+        txt8_01_out = ""
+        txt8_02_out = ""
+        txt8_03_out = ""
+        txt8_04_out = ""
 
         opt0_01_out = ""
         PruefText_out = ""
@@ -436,10 +436,10 @@ weiter:
                 opt7_01_out = file.ReadLine()
                 Haken_out = file.ReadLine()
 
-                Sichtpruefung.txt8_01.Text = file.ReadLine()
-                Sichtpruefung.txt8_02.Text = file.ReadLine()
-                Sichtpruefung.txt8_03.Text = file.ReadLine()
-                Sichtpruefung.txt8_04.Text = file.ReadLine()
+                txt8_01_out = file.ReadLine()
+                txt8_02_out = file.ReadLine()
+                txt8_03_out = file.ReadLine()
+                txt8_04_out = file.ReadLine()
 
                 opt0_01_out = file.ReadLine()
                 PruefText_out = file.ReadLine()
@@ -533,10 +533,10 @@ weiter:
             StreamWriter.WriteLine(Draht_out)
             StreamWriter.WriteLine(opt7_01_out)
             StreamWriter.WriteLine(Haken_out)
-            StreamWriter.WriteLine(Sichtpruefung.txt8_01.Text)
-            StreamWriter.WriteLine(Sichtpruefung.txt8_02.Text)
-            StreamWriter.WriteLine(Sichtpruefung.txt8_03.Text)
-            StreamWriter.WriteLine(Sichtpruefung.txt8_04.Text)
+            StreamWriter.WriteLine(txt8_01_out)
+            StreamWriter.WriteLine(txt8_02_out)
+            StreamWriter.WriteLine(txt8_03_out)
+            StreamWriter.WriteLine(txt8_04_out)
             StreamWriter.WriteLine(opt0_01_out)
             StreamWriter.WriteLine(PruefText_out)
             StreamWriter.WriteLine(Mangel_out)

@@ -630,14 +630,26 @@ Partial Public Class Sichtpruefung
         End If
     End Sub
     ''' <summary>
-    ''' Runs only on load. No other handler in this form updates txt8_01_out to txt8_04_out
-    ''' afterwards.
+    ''' Puts the stored remarks back into the boxes. Setting Text raises the matching TextChanged
+    ''' handler, which writes the same text back into the _out field.
     ''' </summary>
     Private Sub txt8_01_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        txt8_01_out = txt8_01
-        txt8_02_out = txt8_02
-        txt8_03_out = txt8_03
-        txt8_04_out = txt8_04
+        txt8_01.Text = txt8_01_out
+        txt8_02.Text = txt8_02_out
+        txt8_03.Text = txt8_03_out
+        txt8_04.Text = txt8_04_out
+    End Sub
+    Private Sub txt8_01_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt8_01.TextChanged
+        txt8_01_out = txt8_01.Text
+    End Sub
+    Private Sub txt8_02_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt8_02.TextChanged
+        txt8_02_out = txt8_02.Text
+    End Sub
+    Private Sub txt8_03_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt8_03.TextChanged
+        txt8_03_out = txt8_03.Text
+    End Sub
+    Private Sub txt8_04_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt8_04.TextChanged
+        txt8_04_out = txt8_04.Text
     End Sub
     ''' <summary>
     ''' Runs once for each of opt0_01 and opt0_02 when the choice switches, and both runs give the

@@ -98,11 +98,10 @@ Partial Public Class Sichtpruefung
         sw.WriteLine(opt7_01_out)
         sw.WriteLine(Haken_out)
 
-        ' These come from this form's text boxes, not from the txt8_out fields in the module.
-        sw.WriteLine(txt8_01.Text)
-        sw.WriteLine(txt8_02.Text)
-        sw.WriteLine(txt8_03.Text)
-        sw.WriteLine(txt8_04.Text)
+        sw.WriteLine(txt8_01_out)
+        sw.WriteLine(txt8_02_out)
+        sw.WriteLine(txt8_03_out)
+        sw.WriteLine(txt8_04_out)
 
         sw.WriteLine(opt0_01_out)
         sw.WriteLine(PruefText_out)

@@ -89,13 +89,10 @@ Module Variablen1
 
     Public opt7_01_out As String
 
-    ''' <summary>
-    ''' These hold TextBox references rather than strings, unlike the other output fields.
-    ''' </summary>
-    Public txt8_01_out As TextBox
-    Public txt8_02_out As TextBox
-    Public txt8_03_out As TextBox
-    Public txt8_04_out As TextBox
+    Public txt8_01_out As String
+    Public txt8_02_out As String
+    Public txt8_03_out As String
+    Public txt8_04_out As String
 
     Public PruefText_out As String
 

@@ -35,7 +35,7 @@ Public Class DateiTests
                h.OeffnenToolStripMenuItem.PerformClick()
                Assert.Equal({"Huber", "Pfanzelt", "4", "01.12.2026"}, {h.txtName.Text, h.txtHersteller.Text, h.txtZugkraft.Text, h.txtPruefDatum.Text})
                Assert.Equal(DatumSystem, DatumPruefung)
-               Assert.Equal({"in Ordnung", "Flämisches Auge", "Seil ersetzt", "keine"}, {opt1_01_out, Haken_out, Forms.Sichtpruefung.txt8_02.Text, Mangel_out})
+               Assert.Equal({"in Ordnung", "Flämisches Auge", "Seil ersetzt", "keine"}, {opt1_01_out, Haken_out, txt8_02_out, Mangel_out})
                Assert.Equal(420, Rmw1(60))
                Assert.Equal(7, Rmw1(1))
            End Sub)

@@ -57,6 +57,24 @@ Public Class SichtpruefungTests
     End Sub
 
     <Fact>
+    Sub BemerkungBleibtNachDemSchliessen()
+        Dim h = Haupt()
+        Dim pfad = Path.Combine(Ordner, "bemerkung.dat")
+        Ui(Sub()
+               h.cmdNeuePrüefung.PerformClick()
+               Dim s = Oeffnen(h)
+               s.txt8_04.Text = "Haken neu verpressen"
+               Schliessen(s, DialogResult.No)
+               Datei(pfad)
+               h.SpeichernToolStripMenuItem.PerformClick()
+               s = Oeffnen(h)
+               Assert.Equal("Haken neu verpressen", s.txt8_04.Text)
+               Schliessen(s, DialogResult.No)
+           End Sub)
+        Assert.Equal("Haken neu verpressen", File.ReadAllLines(pfad)(56))
+    End Sub
+
+    <Fact>
     Sub UnzulaessigeEndverbindungErzwingtMangelUndSperrt()
         Dim h = Haupt()
         Ui(Sub()

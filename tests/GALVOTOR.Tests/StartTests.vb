@@ -39,7 +39,7 @@ Public Class StartTests
                h.cmdNeuePrüefung.PerformClick()
                Assert.Equal("", h.txtName.Text & h.txtTyp.Text & h.txtZugkraft.Text)
                Assert.Equal("Max Mustermann", h.txtPrüfer.Text)
-               Assert.Equal("", opt1_01_out & Haken_out & Mangel_out & Forms.Sichtpruefung.txt8_01.Text)
+               Assert.Equal("", opt1_01_out & Haken_out & Mangel_out & txt8_01_out)
            End Sub)
     End Sub
 
